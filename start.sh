@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Starts one program (001, 002 or 003) under Mono, with the stand-in web server of stubs/ in front
+# Starts one program (001 or 003) under Mono, with the stand-in web server of stubs/ in front
 # of the addresses it reads: ./start.sh 001
 set -e
 cd "$(dirname "$0")"
@@ -7,7 +7,8 @@ dotnet build all.slnx >/dev/null
 root="$PWD"
 case "$1" in
   001) exe=001_QualeRex/src/bin/Debug/net48/QualeRex.exe; content=stubs/ContentServer/content ;;
-  *) echo "usage: ./start.sh 001"; exit 2 ;;
+  003) exe=003_RadioPlayerv2/src/bin/Debug/net48/RadioPlayerv2.exe; content=stubs/ContentServer/stations ;;
+  *) echo "usage: ./start.sh 001|003"; exit 2 ;;
 esac
 mono stubs/ContentServer/bin/Debug/net48/ContentServer.exe "$content" 8080 &
 server=$!
