@@ -29,19 +29,18 @@ Public Class Edit_Information
                 Else
                     ' The two list files carry the playlist name as a prefix, so they are found by
                     ' the name still held in settings. This rename must happen before
-                    ' Playlist1_Name is updated below. RenameFile takes a bare file name as its
-                    ' second argument and keeps the file in the same folder. It throws if the new
-                    ' name contains a path separator or invalid file name characters, or if the
+                    ' Playlist1_Name is updated below. File.Move is given the whole new path, so the
+                    ' file stays in the slot's folder on any system. It throws if the new name
+                    ' contains a path separator or invalid file name characters, or if the
                     ' target already exists. Example: renaming "Road" to "Drive" turns
                     ' RoadContents.txt into DriveContents.txt.
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & My.Settings.Playlist1_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & My.Settings.Playlist1_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & TextBox1.Text & "Contents.txt")
                     ' Same rename for the second list file, so both files keep the same prefix as
                     ' the setting.
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & My.Settings.Playlist1_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & My.Settings.Playlist1_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & TextBox1.Text & "SafeFileNames.txt")
                     ' The setting changes only after both renames succeed, so a rename that throws
                     ' leaves the setting on the old name.
                     My.Settings.Playlist1_Name = TextBox1.Text
-                    My.Settings.Playlist1_Genre = ComboBox1.Text
                     ' Updates the open playlist view straight away.
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     ' The StreamWriter overwrites this file if it exists and creates it if not.
@@ -71,8 +70,8 @@ Public Class Edit_Information
                 Else
                     ' The source path uses the slot 2 folder, and the renamed file stays in that
                     ' same folder.
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & My.Settings.Playlist2_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & My.Settings.Playlist2_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & My.Settings.Playlist2_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & My.Settings.Playlist2_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist2_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\Playlist 2 Name.txt")
@@ -98,8 +97,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist3_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & My.Settings.Playlist3_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & My.Settings.Playlist3_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & My.Settings.Playlist3_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & My.Settings.Playlist3_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist3_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\Playlist 3 Name.txt")
@@ -122,8 +121,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist4_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & My.Settings.Playlist4_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & My.Settings.Playlist4_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & My.Settings.Playlist4_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & My.Settings.Playlist4_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist4_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\Playlist 4 Name.txt")
@@ -145,8 +144,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist5_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & My.Settings.Playlist5_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & My.Settings.Playlist5_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & My.Settings.Playlist5_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & My.Settings.Playlist5_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist5_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\Playlist 5 Name.txt")
@@ -169,8 +168,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist6_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & My.Settings.Playlist6_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & My.Settings.Playlist6_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & My.Settings.Playlist6_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & My.Settings.Playlist6_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist6_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\Playlist 6 Name.txt")
@@ -194,8 +193,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist7_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & My.Settings.Playlist7_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & My.Settings.Playlist7_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & My.Settings.Playlist7_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & My.Settings.Playlist7_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist7_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\Playlist 7 Name.txt")
@@ -219,8 +218,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist8_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & My.Settings.Playlist8_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & My.Settings.Playlist8_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & My.Settings.Playlist8_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & My.Settings.Playlist8_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist8_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\Playlist 8 Name.txt")
@@ -244,8 +243,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist9_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & My.Settings.Playlist9_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & My.Settings.Playlist9_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & My.Settings.Playlist9_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & My.Settings.Playlist9_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist9_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\Playlist 9 Name.txt")
@@ -269,8 +268,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist10_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & My.Settings.Playlist10_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & My.Settings.Playlist10_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & My.Settings.Playlist10_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & My.Settings.Playlist10_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist10_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\Playlist 10 Name.txt")
@@ -294,8 +293,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist11_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & My.Settings.Playlist11_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & My.Settings.Playlist11_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & My.Settings.Playlist11_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & My.Settings.Playlist11_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist11_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\Playlist 11 Name.txt")
@@ -319,8 +318,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist12_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & My.Settings.Playlist12_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & My.Settings.Playlist12_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & My.Settings.Playlist12_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & My.Settings.Playlist12_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist12_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\Playlist 12 Name.txt")
@@ -344,8 +343,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist13_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & My.Settings.Playlist13_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & My.Settings.Playlist13_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & My.Settings.Playlist13_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & My.Settings.Playlist13_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist13_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\Playlist 13 Name.txt")
@@ -369,8 +368,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist14_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & My.Settings.Playlist14_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & My.Settings.Playlist14_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & My.Settings.Playlist14_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & My.Settings.Playlist14_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist14_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\Playlist 14 Name.txt")
@@ -394,8 +393,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist15_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & My.Settings.Playlist15_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & My.Settings.Playlist15_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & My.Settings.Playlist15_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & My.Settings.Playlist15_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist15_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\Playlist 15 Name.txt")
@@ -418,8 +417,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist16_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & My.Settings.Playlist16_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & My.Settings.Playlist16_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & My.Settings.Playlist16_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & My.Settings.Playlist16_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist16_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\Playlist 16 Name.txt")
@@ -443,8 +442,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist17_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & My.Settings.Playlist17_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & My.Settings.Playlist17_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & My.Settings.Playlist17_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & My.Settings.Playlist17_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist17_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\Playlist 17 Name.txt")
@@ -468,8 +467,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist18_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & My.Settings.Playlist18_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & My.Settings.Playlist18_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & My.Settings.Playlist18_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & My.Settings.Playlist18_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist18_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                 End If
@@ -489,8 +488,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist19_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & My.Settings.Playlist19_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & My.Settings.Playlist19_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & My.Settings.Playlist19_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & My.Settings.Playlist19_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist19_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\Playlist 19 Name.txt")
@@ -514,8 +513,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist20_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & My.Settings.Playlist20_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & My.Settings.Playlist20_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & My.Settings.Playlist20_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & My.Settings.Playlist20_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist20_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\Playlist 20 Name.txt")
@@ -539,8 +538,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist21_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & My.Settings.Playlist21_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & My.Settings.Playlist21_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & My.Settings.Playlist21_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & My.Settings.Playlist21_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist21_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\Playlist 21 Name.txt")
@@ -564,8 +563,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist22_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & My.Settings.Playlist22_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & My.Settings.Playlist22_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & My.Settings.Playlist22_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & My.Settings.Playlist22_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist22_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\Playlist 22 Name.txt")
@@ -589,8 +588,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist23_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 23\" & My.Settings.Playlist23_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 23\" & My.Settings.Playlist23_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 23\" & My.Settings.Playlist23_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 23\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 23\" & My.Settings.Playlist23_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 23\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist23_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 23\Playlist 23 Name.txt")
@@ -615,8 +614,8 @@ Public Class Edit_Information
                 If TextBox1.Text = My.Settings.Playlist24_Name Then
 
                 Else
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 24\" & My.Settings.Playlist24_Name & "Contents.txt", TextBox1.Text & "Contents.txt")
-                    My.Computer.FileSystem.RenameFile("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 24\" & My.Settings.Playlist24_Name & "SafeFileNames.txt", TextBox1.Text & "SafeFileNames.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 24\" & My.Settings.Playlist24_Name & "Contents.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 24\" & TextBox1.Text & "Contents.txt")
+                    IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 24\" & My.Settings.Playlist24_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 24\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist24_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
                     Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 24\Playlist 24 Name.txt")

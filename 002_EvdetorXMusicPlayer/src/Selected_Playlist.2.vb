@@ -13,7 +13,7 @@ Partial Public Class Selected_Playlist
     ''' Closes this window after offering to save, then resets the main window and reopens the
     ''' playlist whose name Label2 shows.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If Changes = True Then
             ' The result is True only for Yes. Choosing No skips saving, and the window still
             ' closes.

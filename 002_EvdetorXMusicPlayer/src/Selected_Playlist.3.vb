@@ -6,7 +6,7 @@ Partial Public Class Selected_Playlist
     ''' Label2's text. If no slot matches, the window is not shown and nothing changes. Adding a
     ''' slot needs new Name and Genre settings plus another block like these.
     ''' </summary>
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' String = follows the project's Option Compare setting and treats Nothing the same as an
         ' empty string, so an unset slot name matches an empty label.
         If Label2.Text = My.Settings.Playlist1_Name Then

@@ -12,7 +12,7 @@ Partial Public Class Selected_Playlist
     ''' it has Form1 reload its albums. Any exception ends the handler silently in the empty Catch,
     ''' which skips the remaining saves and the album reload.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         OpenFileDialog1.Filter = "Image Files|*.jpg;*.gif;*.png;*.bmp"
         ' Clearing FileName first makes an empty FileName after the dialog mean the user
         ' cancelled. Without it, a path picked earlier would survive a cancel and look like a

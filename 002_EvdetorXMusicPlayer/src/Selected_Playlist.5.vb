@@ -14,6 +14,754 @@ Partial Public Class Selected_Playlist
 
 
     ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 1.
+    ''' </summary>
+    Private Sub playlist1()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 1\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 2.
+    ''' </summary>
+    Private Sub playlist2()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 2\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 3.
+    ''' </summary>
+    Private Sub playlist3()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 3\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 4.
+    ''' </summary>
+    Private Sub playlist4()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 4\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 5.
+    ''' </summary>
+    Private Sub playlist5()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 5\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 6.
+    ''' </summary>
+    Private Sub playlist6()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 6\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 7.
+    ''' </summary>
+    Private Sub playlist7()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 7\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 8.
+    ''' </summary>
+    Private Sub playlist8()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 8\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 9.
+    ''' </summary>
+    Private Sub playlist9()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 9\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 10.
+    ''' </summary>
+    Private Sub playlist10()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 10\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 11.
+    ''' </summary>
+    Private Sub playlist11()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 11\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 12.
+    ''' </summary>
+    Private Sub playlist12()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 12\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 13.
+    ''' </summary>
+    Private Sub playlist13()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 13\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 14.
+    ''' </summary>
+    Private Sub playlist14()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 14\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 15.
+    ''' </summary>
+    Private Sub playlist15()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 15\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 16.
+    ''' </summary>
+    Private Sub playlist16()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 16\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 17.
+    ''' </summary>
+    Private Sub playlist17()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 17\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 18.
+    ''' </summary>
+    Private Sub playlist18()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 19.
+    ''' </summary>
+    Private Sub playlist19()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 19\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 20.
+    ''' </summary>
+    Private Sub playlist20()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 20\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 21.
+    ''' </summary>
+    Private Sub playlist21()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 21\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same as playlist23, but for folder Playlist 22.
+    ''' </summary>
+    Private Sub playlist22()
+        If (Directory.Exists("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22") = True) Then
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        Else
+            Directory.CreateDirectory("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22")
+
+            Dim contents As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & Label2.Text & "Contents.txt") 'saves the actual filenames to text file
+            For i As Integer = 0 To ListBox2.Items.Count - 1 'count for actual filenames
+                contents.WriteLine(ListBox2.Items(i))
+            Next
+            contents.Close()
+
+            Dim safefilenames As New StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 22\" & Label2.Text & "SafeFileNames.txt") 'saves the safefilenames to text file
+            For i As Integer = 0 To ListBox1.Items.Count - 1 ' count for safefilenames
+                safefilenames.WriteLine(ListBox1.Items(i))
+            Next
+            safefilenames.Close()
+        End If
+    End Sub
+
+
+    ''' <summary>
     ''' Saves the playlist into folder Playlist 23. Both file names start with Label2.Text, and
     ''' existing files are overwritten, not appended. Line i of Contents.txt and line i of
     ''' SafeFileNames.txt describe the same song. An empty playlist writes two empty files.
@@ -90,7 +838,7 @@ Partial Public Class Selected_Playlist
     ''' Appends the chosen files to both lists. SafeFileNames and FileNames come back in the same
     ''' order, which keeps ListBox1 and ListBox2 matched row for row.
     ''' </summary>
-    Private Sub AddSongsToCurrentPlaylistToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AddSongsToCurrentPlaylistToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AddSongsToCurrentPlaylistToolStripMenuItem.Click
         OpenFileDialog1.Filter = ("Audio Files(*.wav,*.mp3,*.mpeg,*.snd,*.au,*.aif,*.aifc,*.aiff,*.wma)|*.wav;*.mp3;*.mpeg;*.m4a;*.snd;*.au;*.aif;*.aifc;*.aiff;*.wma")
         ' Cleared first so that an empty FileName after ShowDialog means the user cancelled.
         OpenFileDialog1.FileName = ("")
@@ -123,7 +871,7 @@ Partial Public Class Selected_Playlist
     ''' <summary>
     ''' Both lists are cleared together so they stay the same length.
     ''' </summary>
-    Private Sub DeleteAllSongsFromPlaylistToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub DeleteAllSongsFromPlaylistToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DeleteAllSongsFromPlaylistToolStripMenuItem.Click
         Changes = True
         ListBox2.Items.Clear()
         ListBox1.Items.Clear()
@@ -133,7 +881,7 @@ Partial Public Class Selected_Playlist
     ''' Removes the selected song from both lists. This relies on ListBox2 holding the full path at
     ''' the same index as the name in ListBox1.
     ''' </summary>
-    Private Sub DeleteSelectedSongFromPlaylistToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub DeleteSelectedSongFromPlaylistToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DeleteSelectedSongFromPlaylistToolStripMenuItem.Click
         Changes = True
         Try
             ' Mirrors the selection so the matching path is the one removed.
@@ -158,7 +906,7 @@ Partial Public Class Selected_Playlist
         End Try
     End Sub
 
-    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
         Me.Close()
     End Sub
 
@@ -226,7 +974,7 @@ Partial Public Class Selected_Playlist
     ''' <summary>
     ''' Opens the help channel in the default browser only when the user answers Yes.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If MsgBox("If You Are Having Trouble With Using This Program Then Please Use Our Youtube. Would You Like To Go There Now?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             System.Diagnostics.Process.Start("http://www.youtube.com/user/SampleHelpChannel")
         Else

@@ -475,4 +475,105 @@ Partial Public Class Selected_Playlist
 
     End Sub
 
+
+    ''' <summary>
+    ''' Saves the lists into the folder of every slot whose name equals Label2.Text. Button2 runs
+    ''' this through PerformClick when the user agrees to save before closing.
+    ''' </summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If Label2.Text = My.Settings.Playlist1_Name Then
+            playlist1()
+        End If
+        If Label2.Text = My.Settings.Playlist2_Name Then
+            playlist2()
+        End If
+        If Label2.Text = My.Settings.Playlist3_Name Then
+            playlist3()
+        End If
+        If Label2.Text = My.Settings.Playlist4_Name Then
+            playlist4()
+        End If
+        If Label2.Text = My.Settings.Playlist5_Name Then
+            playlist5()
+        End If
+        If Label2.Text = My.Settings.Playlist6_Name Then
+            playlist6()
+        End If
+        If Label2.Text = My.Settings.Playlist7_Name Then
+            playlist7()
+        End If
+        If Label2.Text = My.Settings.Playlist8_Name Then
+            playlist8()
+        End If
+        If Label2.Text = My.Settings.Playlist9_Name Then
+            playlist9()
+        End If
+        If Label2.Text = My.Settings.Playlist10_Name Then
+            playlist10()
+        End If
+        If Label2.Text = My.Settings.Playlist11_Name Then
+            playlist11()
+        End If
+        If Label2.Text = My.Settings.Playlist12_Name Then
+            playlist12()
+        End If
+        If Label2.Text = My.Settings.Playlist13_Name Then
+            playlist13()
+        End If
+        If Label2.Text = My.Settings.Playlist14_Name Then
+            playlist14()
+        End If
+        If Label2.Text = My.Settings.Playlist15_Name Then
+            playlist15()
+        End If
+        If Label2.Text = My.Settings.Playlist16_Name Then
+            playlist16()
+        End If
+        If Label2.Text = My.Settings.Playlist17_Name Then
+            playlist17()
+        End If
+        If Label2.Text = My.Settings.Playlist18_Name Then
+            playlist18()
+        End If
+        If Label2.Text = My.Settings.Playlist19_Name Then
+            playlist19()
+        End If
+        If Label2.Text = My.Settings.Playlist20_Name Then
+            playlist20()
+        End If
+        If Label2.Text = My.Settings.Playlist21_Name Then
+            playlist21()
+        End If
+        If Label2.Text = My.Settings.Playlist22_Name Then
+            playlist22()
+        End If
+        If Label2.Text = My.Settings.Playlist23_Name Then
+            playlist23()
+        End If
+        If Label2.Text = My.Settings.Playlist24_Name Then
+            playlist24()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Applies the saved colour theme, in the same order as Edit_Information_Load.
+    ''' </summary>
+    Private Sub Selected_Playlist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If My.Settings.Classic_Silver = True Then
+            Classic_silver()
+        End If
+
+        If My.Settings.Default_Black = True Then
+            default_black()
+        End If
+
+        If My.Settings.aqua_blue = True Then
+            aqua_blue()
+        End If
+
+        If My.Settings.Pacific_red = True Then
+            pacific_red()
+        End If
+    End Sub
+
 End Class
