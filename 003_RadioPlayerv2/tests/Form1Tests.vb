@@ -124,7 +124,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PlayOfAStationWithNoAnswerShowsTheError()
-        Click("TheArrow")
+        Click("rokbritish")
         Click("Play")
         Dialogs.PumpUntil(Function() dialogs.Messages.Count > 0)
         Assert.Equal("An Unknown Error has Occoured", form.stationlabel.Text)
