@@ -47,6 +47,14 @@ Public Class Form1Tests
         Dialogs.PumpUntil(Function() form.Label2.Text = "news 1st News-Name" AndAlso form.Button3.Visible)
     End Sub
 
+    ''' <summary>Serves the artists section and opens it through its header after the start.</summary>
+    Private Sub StartOnArtists()
+        ServeSection("artist", "Artist-Name", "Artist-Genre", "Artist-Description")
+        StartOnNews()
+        Invoke("Label11_Click", form.Label11, EventArgs.Empty)
+        Dialogs.PumpUntil(Function() form.Label2.Text = "artist 1st Artist-Name" AndAlso form.Button3.Visible)
+    End Sub
+
     Private Function Invoke(name As String, ParamArray args As Object()) As Object
         Try
             Return GetType(QualeRex.Form1).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, args)
@@ -106,10 +114,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ArtistsHeaderFillsTheColumns()
-        ServeSection("artist", "Artist-Name", "Artist-Genre", "Artist-Description")
-        StartOnNews()
-        Invoke("Label11_Click", form.Label11, EventArgs.Empty)
-        Dialogs.PumpUntil(Function() form.Label2.Text = "artist 1st Artist-Name" AndAlso form.Button3.Visible)
+        StartOnArtists()
         Assert.Equal("Genre: artist 3rd Artist-Genre", form.Label10.Text)
         Assert.Equal("artist 2nd Artist-Description", form.RichTextBox2.Text)
         Assert.Equal("artist 3rd Button-Text", form.Button3.Text)
@@ -117,10 +122,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub NewsHeaderReloadsTheNewsAfterAnotherSection()
-        ServeSection("artist", "Artist-Name", "Artist-Genre", "Artist-Description")
-        StartOnNews()
-        Invoke("Label11_Click", form.Label11, EventArgs.Empty)
-        Dialogs.PumpUntil(Function() form.Label2.Text = "artist 1st Artist-Name" AndAlso form.Button3.Visible)
+        StartOnArtists()
         Invoke("Label4_Click_1", form.Label4, EventArgs.Empty)
         Dialogs.PumpUntil(Function() form.Label2.Text = "news 1st News-Name" AndAlso form.Button3.Visible)
         Assert.Equal("Date: news 2nd News-Date", form.Label7.Text)
@@ -128,11 +130,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ColumnButtonReadsTheSelectedSectionsLinkAndOpensIt()
-        ServeSection("artist", "Artist-Name", "Artist-Genre", "Artist-Description")
         Serve("artist/2nd-Colom-Button-Link.txt", "http://www.content-server.example/artist")
-        StartOnNews()
-        Invoke("Label11_Click", form.Label11, EventArgs.Empty)
-        Dialogs.PumpUntil(Function() form.Button3.Visible AndAlso form.Label2.Text = "artist 1st Artist-Name")
+        StartOnArtists()
         form.Button2.PerformClick()
         Dialogs.PumpUntil(Function() dialogs.Messages.Count > 0)
         ' The link was read from artist/ (news/ serves none) and accepted; only the browser, which
