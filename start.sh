@@ -12,6 +12,9 @@ case "$1" in
   003) exe=003_RadioPlayerv2/src/bin/Debug/net48/RadioPlayerv2.exe; content=stubs/ContentServer/stations ;;
   *) echo "usage: ./start.sh 001|002|003"; exit 2 ;;
 esac
+# Mono's trust store, in a scratch folder, takes the stand-in server's certificate.
+export XDG_CONFIG_HOME="$(mktemp -d)"
+cert-sync --quiet --user stubs/ContentServer/content-server.pem
 mono stubs/ContentServer/bin/Debug/net48/ContentServer.exe "$content" 8080 &
 server=$!
 trap 'kill $server' EXIT

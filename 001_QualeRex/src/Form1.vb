@@ -27,7 +27,7 @@ Public Class Form1
 
 
             Dim UAR As String
-            UAR = getDescription("http://www.content-server.example/falconx/desktop-app/update/Update-Required-Add-Text.txt")
+            UAR = getDescription("https://www.content-server.example/falconx/desktop-app/update/Update-Required-Add-Text.txt")
 
             ' In Visual Basic, Nothing = "" is True. A failed update check therefore counts as "no
             ' update" and goes straight to loading news. Any non-empty content, even a lone
@@ -39,9 +39,15 @@ Public Class Form1
             Else
                 If MsgBox("An Update Is Availiable, Please Click Yes To Download The New Installer", vbYesNo) = vbYes Then
                     ' The installer link is read from a second server file. The form closes only
-                    ' after OpenLink has accepted the address and started the browser.
-                    OpenLink(getDescription("http://www.content-server.example/falconx/desktop-app/update/Update-Required-Add-Link.txt"))
-                    Me.Close()
+                    ' after OpenLink has accepted the address and started the browser; otherwise
+                    ' the error is shown and the news section loads.
+                    Try
+                        OpenLink(getDescription("https://www.content-server.example/falconx/desktop-app/update/Update-Required-Add-Link.txt"))
+                        Me.Close()
+                    Catch ex As Exception
+                        MsgBox("An Error Has Occured. Please Close And Re-open The Program. If This Error Continues Then Please Contact Us Using the Report A Bug Section On Our Site : http://www.content-server.example/falconx")
+                        Timer3.Start()
+                    End Try
                 Else
                     Timer3.Start()
                 End If
@@ -71,9 +77,12 @@ Public Class Form1
             req = Net.WebRequest.Create(Address)
             resp = req.GetResponse()
 
-            stremReader = New IO.StreamReader(resp.GetResponseStream())
-            myText = stremReader.ReadToEnd()
-            stremReader.Close()
+            ' Closing the response closes its stream too, even when the read fails.
+            Using resp
+                stremReader = New IO.StreamReader(resp.GetResponseStream())
+                myText = stremReader.ReadToEnd()
+                stremReader.Close()
+            End Using
 
             Return myText
         Catch ex As Exception

@@ -8,6 +8,7 @@ Public Class Form1Tests
     Implements IDisposable
 
     Const Site As String = "falconx/desktop-app/"
+    Const ErrorMessage As String = "An Error Has Occured. Please Close And Re-open The Program. If This Error Continues Then Please Contact Us Using the Report A Bug Section On Our Site : http://www.content-server.example/falconx"
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly server As ContentServer
     Private ReadOnly dialogs As New Dialogs
@@ -81,18 +82,32 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub UpdateIsReadOverHttps()
+        ' Plain http addresses pass the stand-in server by and find no server at all.
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", server.Port) With {.BypassList = {"^http://"}}
+        Serve("update/Update-Required-Add-Text.txt", "Version 2")
+        dialogs.Answer = DialogResult.No
+        Start()
+        Assert.Equal("An Update Is Availiable, Please Click Yes To Download The New Installer", dialogs.Messages.First())
+    End Sub
+
+    <Fact>
     Public Sub UpdateAnsweredYesHandsTheInstallerLinkToTheBrowser()
         Serve("update/Update-Required-Add-Text.txt", "Version 2")
         Serve("update/Update-Required-Add-Link.txt", "http://www.content-server.example/installer")
         dialogs.Answer = DialogResult.Yes
         ' OpenLink accepted the link and Process.Start tried the browser, which Mono cannot start
-        ' here; a refused link would be an ArgumentException.
-        Dim thrown As Exception = Nothing
-        Dim handler As Threading.ThreadExceptionEventHandler = Sub(sender, e) thrown = e.Exception
-        AddHandler Application.ThreadException, handler
-        Start()
-        RemoveHandler Application.ThreadException, handler
-        Assert.IsType(Of ComponentModel.Win32Exception)(thrown)
+        ' here: the error is shown and the news section loads.
+        StartOnNews()
+        Assert.Equal({"An Update Is Availiable, Please Click Yes To Download The New Installer", ErrorMessage}, dialogs.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateAnsweredYesWithNoLinkShowsTheErrorAndLoadsTheNews()
+        Serve("update/Update-Required-Add-Text.txt", "Version 2")
+        dialogs.Answer = DialogResult.Yes
+        StartOnNews()
+        Assert.Equal({"An Update Is Availiable, Please Click Yes To Download The New Installer", "Connection To The Server Has Been Lost.Please Try Again Later", ErrorMessage}, dialogs.Messages)
     End Sub
 
     <Fact>
@@ -157,7 +172,7 @@ Public Class Form1Tests
         StartOnNews()
         form.Button1.PerformClick()
         Dialogs.PumpUntil(Function() dialogs.Messages.Count > 0)
-        Assert.Equal({"An Error Has Occured. Please Close And Re-open The Program. If This Error Continues Then Please Contact Us Using the Report A Bug Section On Our Site : http://www.content-server.example/falconx"}, dialogs.Messages)
+        Assert.Equal({ErrorMessage}, dialogs.Messages)
     End Sub
 
     <Theory>
