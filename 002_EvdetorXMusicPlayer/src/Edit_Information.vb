@@ -471,6 +471,10 @@ Public Class Edit_Information
                     IO.File.Move("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & My.Settings.Playlist18_Name & "SafeFileNames.txt", "C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\" & TextBox1.Text & "SafeFileNames.txt")
                     My.Settings.Playlist18_Name = TextBox1.Text
                     Selected_Playlist.Label2.Text = TextBox1.Text
+                    Dim tw As New IO.StreamWriter("C:\ProgramData\Evdetor X Music Player\Playlists\Content\Playlist 18\Playlist 18 Name.txt")
+                    tw.WriteLine(TextBox1.Text)
+                    tw.Close()
+
                 End If
                 If ComboBox1.Text = My.Settings.Playlist18_Genre Then
 

@@ -41,6 +41,8 @@ Partial Public Class Selected_Playlist
                 ' For example, a 400x300 photo becomes 104x96, squeezed horizontally.
                 Dim newSize As Size = New Size(104, 96)
                 Dim img As Image = New Bitmap(PictureBox1.BackgroundImage, newSize)
+                ' Disposing the full-size image lets go of the picked file.
+                PictureBox1.BackgroundImage.Dispose()
                 PictureBox1.BackgroundImage = img
                 ' Stretch fills the control with the 104x96 bitmap whatever the control's own
                 ' size.
@@ -55,6 +57,7 @@ Partial Public Class Selected_Playlist
                 ' same reason.
                 Dim NewSize2 As Size = New Size(60, 55)
                 img = New Bitmap(PictureBox2.BackgroundImage, NewSize2)
+                PictureBox2.BackgroundImage.Dispose()
                 PictureBox2.BackgroundImage = img
                 PictureBox2.BackgroundImageLayout = ImageLayout.Stretch
             End If

@@ -886,10 +886,11 @@ Partial Public Class Selected_Playlist
         Try
             ' Mirrors the selection so the matching path is the one removed.
             ListBox2.SelectedIndex = ListBox1.SelectedIndex
-            ListBox1.Items.Remove(ListBox1.SelectedItem)
+            ' Removed by place, not by value, so a song of the same name elsewhere stays.
+            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
             ' The selection is then reset with the string "0", which is converted to an Integer.
             ' On a list left empty, index 0 throws and the Catch runs.
-            ListBox2.Items.Remove(ListBox2.SelectedItem)
+            ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
 
             'reset the default value to 0
             ListBox1.SelectedIndex = "0"

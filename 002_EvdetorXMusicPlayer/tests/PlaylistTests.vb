@@ -125,6 +125,18 @@ Public Class PlaylistTests
     End Sub
 
     <Fact>
+    Public Sub DeletingTheLaterOfTwoSongsOfOneNameKeepsTheListsPaired()
+        WritePlaylist(1, "Road")
+        Choose(1)
+        chosen = {"/music/x.mp3", "/music/y.mp3", "/other/x.mp3"}
+        Playlist.AddSongsToCurrentPlaylistToolStripMenuItem.PerformClick()
+        Playlist.ListBox1.SelectedIndex = 2
+        Playlist.DeleteSelectedSongFromPlaylistToolStripMenuItem.PerformClick()
+        Assert.Equal({"x.mp3", "y.mp3"}, Items(Playlist.ListBox1))
+        Assert.Equal({"/music/x.mp3", "/music/y.mp3"}, Items(Playlist.ListBox2))
+    End Sub
+
+    <Fact>
     Public Sub DeletingTheLastSongLeavesBothListsEmpty()
         WritePlaylist(1, "Road", "a.mp3")
         Choose(1)
@@ -205,6 +217,14 @@ Public Class PlaylistTests
         settings.Reload()
         Assert.Equal("Drive", settings.Playlist15_Name)
         Assert.Equal("Rock", settings.Playlist15_Genre)
+    End Sub
+
+    <Fact>
+    Public Sub EditInformationOfSlot18WritesItsNewName()
+        WritePlaylist(18, "Road", "a.mp3")
+        Choose(18)
+        EditInformation("Drive", "Rock")
+        Assert.Equal("Drive" & Environment.NewLine, File.ReadAllText(Content & "18\Playlist 18 Name.txt"))
     End Sub
 
     <Fact>
