@@ -303,6 +303,7 @@ Public Class Form1
         ' ShowDialog is modal, so the main window takes no clicks until the About window closes. A
         ' new About is created on every click.
         aboutwin.ShowDialog()
+        aboutwin.Dispose()
     End Sub
 
     Private Sub AxWindowsMediaPlayer1_Buffering(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_BufferingEvent) Handles AxWindowsMediaPlayer1.Buffering
