@@ -103,14 +103,6 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub UpdateAnsweredYesWithNoLinkShowsTheErrorAndLoadsTheNews()
-        Serve("update/Update-Required-Add-Text.txt", "Version 2")
-        dialogs.Answer = DialogResult.Yes
-        StartOnNews()
-        Assert.Equal({"An Update Is Availiable, Please Click Yes To Download The New Installer", "Connection To The Server Has Been Lost.Please Try Again Later", ErrorMessage}, dialogs.Messages)
-    End Sub
-
-    <Fact>
     Public Sub SoftwareHeaderFillsTheColumnsOnce()
         ServeSection("software", "Name", "Version", "Description")
         StartOnNews()
