@@ -57,7 +57,7 @@ Public Class ContentServer
                 ' the certificate content-server.pfx (www.content-server.example).
                 Dim established As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 Connection established" & vbCrLf & vbCrLf)
                 stream.Write(established, 0, established.Length)
-                Using secure As New SslStream(stream)
+                Using secure As New SslStream(stream, True)
                     Try
                         secure.AuthenticateAsServer(certificate)
                     Catch ex As IOException
@@ -69,6 +69,17 @@ Public Class ContentServer
             Else
                 Reply(stream, requestLine)
             End If
+            ' Closing with the client's bytes unread would reset the connection and could lose the
+            ' answer on its way, so the client is told the answer is whole and heard out first.
+            client.Client.Shutdown(SocketShutdown.Send)
+            stream.ReadTimeout = 1000
+            Dim rest(1023) As Byte
+            Try
+                While stream.Read(rest, 0, rest.Length) > 0
+                End While
+            Catch ex As IOException
+                ' The client kept the connection open past the wait, or reset it.
+            End Try
         End Using
     End Sub
 
