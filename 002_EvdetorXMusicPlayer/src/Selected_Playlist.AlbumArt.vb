@@ -1,5 +1,4 @@
 Partial Public Class Selected_Playlist
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog

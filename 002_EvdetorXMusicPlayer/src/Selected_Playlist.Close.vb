@@ -1,5 +1,4 @@
 Partial Public Class Selected_Playlist
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -1,5 +1,4 @@
 Partial Public Class Selected_Playlist
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Fills the edit window from whichever of the 24 fixed setting slots has a name equal to

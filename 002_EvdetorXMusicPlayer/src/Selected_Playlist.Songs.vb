@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class Selected_Playlist
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

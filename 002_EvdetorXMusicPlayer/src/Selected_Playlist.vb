@@ -1,5 +1,4 @@
 Partial Public Class Selected_Playlist
-    Inherits Form
 
     ''' <summary>
     ''' Loads the playlist whose stored name equals Label2.Text, checking all 24 playlist slots in
